@@ -130,20 +130,15 @@ Namespace System.Windows.Forms
                 Dim menu_item As New ToolStripMenuItem()
                 menu_items = menu_item.DropDownItems
                 ToolItem = menu_item
-                AddHandler ToolItem.Click, Sub() OnClick()
-            ElseIf Style = RibbonButtonStyle.SplitDropDown Then
-                Dim split As New ToolStripSplitButton()
-                menu_items = split.DropDownItems
-                ToolItem = split
-                AddHandler split.ButtonClick, Sub() OnClick()
-            ElseIf Style = RibbonButtonStyle.DropDown Then
+            ElseIf Style = RibbonButtonStyle.Normal Then
+                ToolItem = New ToolStripButton()
+            Else
+                ' A split button shows as a drop-down button too: Mono's split buttons don't open.
                 Dim drop_down As New ToolStripDropDownButton()
                 menu_items = drop_down.DropDownItems
                 ToolItem = drop_down
-            Else
-                ToolItem = New ToolStripButton()
-                AddHandler ToolItem.Click, Sub() OnClick()
             End If
+            AddHandler ToolItem.Click, Sub() OnClick()
             If Style <> RibbonButtonStyle.Normal Then
                 For Each item As RibbonItem In DropDownItems
                     item.AddTo(menu_items, True)
