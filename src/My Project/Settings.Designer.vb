@@ -26,16 +26,13 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("http://www.maker.example/paintribbon/")> _
-        Public Property UpdateUrl() As String
+        Public ReadOnly Property UpdateUrl() As String
             Get
                 Return CType(Me("UpdateUrl"), String)
             End Get
-            Set(ByVal value As String)
-                Me("UpdateUrl") = value
-            End Set
         End Property
     End Class
 End Namespace

@@ -10,7 +10,7 @@ Module Child
             Case "close"
                 form.Close()
             Case "download"
-                Global.PaintRibbon.My.MySettings.Default.UpdateUrl = args(1)
+                Global.PaintRibbon.My.MySettings.Default("UpdateUrl") = args(1)
                 Click(form, form.RibbonOrbOptionButton1)
                 Application.OpenForms.OfType(Of PaintRibbon.Updates)().Single().Button1.PerformClick()
                 form.Close()

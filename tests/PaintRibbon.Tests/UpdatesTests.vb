@@ -17,7 +17,7 @@ Public Class UpdatesTests
 
     ' Opens the Updates window from the orb against the folder at address.
     Private Shared Function CheckForUpdates(ByVal form As Form1, ByVal address As String) As Updates
-        Global.PaintRibbon.My.MySettings.Default.UpdateUrl = address
+        Global.PaintRibbon.My.MySettings.Default("UpdateUrl") = address
         Click(form, form.RibbonOrbOptionButton1)
         Return Application.OpenForms.OfType(Of Updates)().Single()
     End Function
