@@ -17,8 +17,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RibbonOrbMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonOrbMenuItem14.Click
-        ' Ends the process at once. FormClosing is not raised, so its download check does not run.
-        System.Environment.Exit(0)
+        ' Closes the window, so FormClosing waits for a running download before the process ends.
+        Me.Close()
 
     End Sub
 

@@ -13,7 +13,7 @@ Module Child
                 Global.PaintRibbon.My.MySettings.Default("UpdateUrl") = args(1)
                 Click(form, form.RibbonOrbOptionButton1)
                 Application.OpenForms.OfType(Of PaintRibbon.Updates)().Single().Button1.PerformClick()
-                form.Close()
+                If args(2) = "exit" Then Click(form, form.RibbonOrbMenuItem14) Else form.Close()
                 Console.WriteLine("hidden " & Not form.Visible)
                 Console.Out.Flush()
                 Application.Run()

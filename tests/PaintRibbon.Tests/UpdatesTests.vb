@@ -49,9 +49,10 @@ Public Class UpdatesTests
         form.Dispose()
     End Sub
 
-    <Fact> Public Sub ClosingTheMainWindowDuringADownloadWaitsForItThenEnds()
+    <Theory, InlineData("close"), InlineData("exit")>
+    Public Sub ClosingTheMainWindowDuringADownloadWaitsForItThenEnds(ByVal job As String)
         Dim gate As New ManualResetEvent(False)
-        Dim program As Process = Child.Start("download " & Serve(Files("9.9"), gate))
+        Dim program As Process = Child.Start("download " & Serve(Files("9.9"), gate) & " " & job)
         Assert.Equal("hidden True", program.StandardOutput.ReadLine())
         Thread.Sleep(500)
         Assert.False(program.HasExited)
