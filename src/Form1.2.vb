@@ -72,7 +72,7 @@ Partial Public Class Form1
                 AddHandler PictureBox1.MouseMove, AddressOf NewDrawable_MouseMove
                 AddHandler PictureBox1.MouseUp, AddressOf NewDrawable_MouseUp
             End If
-            ' Freehand mode only records the starting point here. Nothing is added to m_Picture.
+            ' Freehand mode only records the starting point here. Each move adds a segment.
             If RibbonButton8.Checked Then
                 m_Drawing = True
                 m_LastX = e.X
@@ -97,10 +97,13 @@ Partial Public Class Form1
 
             If m_Drawing Then
 
-                ' Freehand segments go straight onto the control's surface. Paint redraws only
-                ' m_Picture, so a later repaint does not bring these segments back.
+                ' Each freehand segment joins m_Picture in colour 1 at the chosen width, so a repaint
+                ' or a save keeps it, and goes straight onto the control's surface at once.
+                Dim segment As New DrawLine(m_CurrentForeColor, m_CurrentLineWidth, m_LastX, m_LastY, e.X, e.Y)
+                m_Picture.Add(segment)
                 gr = PictureBox1.CreateGraphics()
-                gr.DrawLine(Pens.Black, m_LastX, m_LastY, e.X, e.Y)
+                segment.Draw(gr)
+                gr.Dispose()
 
                 m_LastX = e.X
                 m_LastY = e.Y

@@ -63,21 +63,23 @@ Public Class DrawingTests
         form.Dispose()
     End Sub
 
-    <Fact> Public Sub FreehandDrawsOnTheScreenOutsideThePicture()
+    <Fact> Public Sub FreehandDrawsOnTheScreenAndKeepsItsStrokesInThePicture()
         Dim form As Form1 = ShowForm1()
         Click(form, form.RibbonButton8)
         Assert.False(form.RibbonButton16.Checked)
+        Click(form, form.RibbonButton36)
+        Click(form, form.RibbonButton32)
         Drag(form, 20, 80, 200, 80)
         Dim screen As New Bitmap(300, 150)
         Using gr As Graphics = Graphics.FromImage(screen)
             gr.CopyFromScreen(form.PictureBox1.PointToScreen(Point.Empty), Point.Empty, screen.Size)
         End Using
-        Dim black As Boolean = False
-        For y As Integer = 75 To 85
-            black = black OrElse screen.GetPixel(100, y).ToArgb() = Color.Black.ToArgb()
-        Next
-        Assert.True(black)
-        Assert.True(IsWhite(Ui.Canvas(form).GetPixel(100, 80)))
+        Assert.Equal(Color.Red.ToArgb(), screen.GetPixel(100, 80).ToArgb())
+        ' A repaint draws the strokes again, in colour 1 at the chosen width.
+        Dim canvas As Bitmap = Ui.Canvas(form)
+        Assert.Equal(Color.Red.ToArgb(), canvas.GetPixel(100, 77).ToArgb())
+        Assert.Equal(Color.Red.ToArgb(), canvas.GetPixel(100, 83).ToArgb())
+        Assert.True(IsWhite(canvas.GetPixel(100, 90)))
         form.Dispose()
     End Sub
 
