@@ -13,7 +13,9 @@ Partial Public Class Form1
     Private Sub RibbonOrbMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonOrbMenuItem1.Click
         m_Picture = New PictureDraw(Color.White)
         ' Draws the blank picture straight onto the control instead of waiting for a Paint event.
-        m_Picture.Draw(PictureBox1.CreateGraphics())
+        Using gr As Graphics = PictureBox1.CreateGraphics()
+            m_Picture.Draw(gr)
+        End Using
     End Sub
 
     Private Sub RibbonOrbMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonOrbMenuItem14.Click
@@ -34,7 +36,7 @@ Partial Public Class Form1
                 m_Picture = Picture
                 PictureBox1.Invalidate()
             End If
-            SaveFileDialog1.InitialDirectory = OpenFileDialog1.FileName
+            SaveFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(OpenFileDialog1.FileName)
         End If
     End Sub
 
@@ -316,14 +318,14 @@ Partial Public Class Form1
         If SaveFileDialog1.ShowDialog = DialogResult.OK Then
             ' The ribbon button below does the same save. Keep the two in step.
             m_Picture.SavePicture(SaveFileDialog1.FileName)
-            OpenFileDialog1.InitialDirectory = SaveFileDialog1.FileName
+            OpenFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(SaveFileDialog1.FileName)
         End If
     End Sub
 
     Private Sub RibbonButton37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonButton37.Click
         If SaveFileDialog1.ShowDialog = DialogResult.OK Then
             m_Picture.SavePicture(SaveFileDialog1.FileName)
-            OpenFileDialog1.InitialDirectory = SaveFileDialog1.FileName
+            OpenFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(SaveFileDialog1.FileName)
         End If
     End Sub
     Private Sub RibbonOrbMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonOrbMenuItem13.Click
@@ -393,6 +395,7 @@ Partial Public Class Form1
                     ' appears first. The offer is made only when the toolbar key is absent.
                     Timer1.Start()
                 Else
+                    key.Close()
                 End If
             Else
                 Dim key2 As RegistryKey
@@ -402,6 +405,7 @@ Partial Public Class Form1
                 If IsNothing(key2) Then
                     Timer1.Start()
                 Else
+                    key2.Close()
                 End If
             End If
 
