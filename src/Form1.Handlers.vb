@@ -293,25 +293,25 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RibbonButton26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonButton26.Click
-        ' Line widths offered are 1, 3, 5, 7 and 10. The string converts to the Integer field when
-        ' assigned. The width is only used for shapes drawn after this.
-        m_CurrentLineWidth = "1"
+        ' Line widths offered are 1, 3, 5, 7 and 10. The width is only used for shapes drawn
+        ' after this.
+        m_CurrentLineWidth = 1
     End Sub
 
     Private Sub RibbonButton33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonButton33.Click
-        m_CurrentLineWidth = "3"
+        m_CurrentLineWidth = 3
     End Sub
 
     Private Sub RibbonButton34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonButton34.Click
-        m_CurrentLineWidth = "5"
+        m_CurrentLineWidth = 5
     End Sub
 
     Private Sub RibbonButton35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonButton35.Click
-        m_CurrentLineWidth = "7"
+        m_CurrentLineWidth = 7
     End Sub
 
     Private Sub RibbonButton36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonButton36.Click
-        m_CurrentLineWidth = "10"
+        m_CurrentLineWidth = 10
     End Sub
 
     Private Sub RibbonOrbMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonOrbMenuItem3.Click
@@ -332,7 +332,7 @@ Partial Public Class Form1
         ' Manual start position lets the dialog open at this form's top-left corner instead of the
         ' default spot.
         Form2.StartPosition = FormStartPosition.Manual
-        Form2.Location = New Point(Me.Location.X, Me.Location.Y)
+        Form2.Location = Me.Location
         Form2.ShowDialog()
     End Sub
 
@@ -368,7 +368,7 @@ Partial Public Class Form1
             System.Environment.Exit(0)
         End If
     End Sub
-    Function getOSPlatForm() As String
+    Function GetProcessPlatform() As String
         Dim Platform As String = Nothing
         ' This checks the process, not Windows itself. IntPtr.Size is 4 in a 32-bit process (4*8 =
         ' 32) and 8 in a 64-bit one.
@@ -385,7 +385,7 @@ Partial Public Class Form1
             ' first run, even if the app then ends early.
             My.Settings.AlreadyOpened = True
             My.Settings.Save()
-            Dim Platform As String = getOSPlatForm()
+            Dim Platform As String = GetProcessPlatform()
             If Platform = "X86" Then
                 Dim key As RegistryKey
 
@@ -414,10 +414,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RibbonOrbMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonOrbMenuItem15.Click
-        Dim Link As String
-        Link = "http://www.maker.example/paintribboncomplete"
         ' Process.Start hands the address to the shell, which opens it in the default browser.
-        Process.Start(Link)
+        Process.Start("http://www.maker.example/paintribboncomplete")
     End Sub
 
     Private Sub RibbonOrbOptionButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonOrbOptionButton1.Click
@@ -494,7 +492,7 @@ Partial Public Class Form1
         ' would tick again and open the offer a second time.
         Timer1.Stop()
         BingWindow.StartPosition = FormStartPosition.Manual
-        BingWindow.Location = New Point(Me.Location.X, Me.Location.Y)
+        BingWindow.Location = Me.Location
         BingWindow.ShowDialog()
     End Sub
 
