@@ -1,7 +1,7 @@
 Imports System.Drawing.Drawing2D
 Imports System.Math
 
-<Serializable()> Public Class Geometry
+Public Class Geometry
     ' How many pixels away a point may be and still be on a line.
     Public Const CloseDistance As Integer = 3
 

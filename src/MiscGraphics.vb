@@ -1,4 +1,4 @@
-<Serializable()> Public Class MiscGraphics
+Public Class MiscGraphics
     Public Const GrabHandleHalfWidth As Integer = 3
 
     ' Draw a small square handle centred on the point.

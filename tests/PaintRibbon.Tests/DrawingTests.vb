@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Runtime.Serialization.Formatters.Binary
 Imports PaintRibbon
 
-' Jobs 3 to 14, through Form1's ribbon and canvas, then the rules of the drawing model.
+' Drawing through Form1's ribbon and canvas, then the rules of the drawing model.
 Public Class DrawingTests
 
     Private Shared Function IsWhite(ByVal c As Color) As Boolean

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports PaintRibbon
 
-' Jobs 1, 2, 15, 17 and 18: the start, the first-run offer, About, Register, Exit and close.
+' The start, the first-run offer, About, Register, Exit and close.
 Public Class StartTests
 
     <Fact> Public Sub TheStartOpensForm1WithItsRibbonAndABlankCanvas()

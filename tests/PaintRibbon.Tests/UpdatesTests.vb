@@ -3,7 +3,7 @@ Imports System.Text
 Imports System.Threading
 Imports PaintRibbon
 
-' Job 16: Check For Updates against a server of the test's own on 127.0.0.1.
+' Check For Updates against a server of the test's own on 127.0.0.1.
 Public Class UpdatesTests
 
     Private Shared ReadOnly SetupFile As String = Path.Combine(Path.GetTempPath(), "PaintRibbonSetup.exe")
